@@ -1,0 +1,4 @@
+Partial Public Class StudioTransfert
+    Inherits System.Windows.Forms.Form
+
+End Class
