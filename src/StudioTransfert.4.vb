@@ -229,7 +229,8 @@ Partial Public Class StudioTransfert
 
     Private Sub GDG_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GammaRR.ValueChanged, GammaGR.ValueChanged, GammaBR.ValueChanged, HistoR.ValueChanged, BalanceR.ValueChanged, DecalRR.ValueChanged, DecalGR.ValueChanged, DecalBR.ValueChanged, GainRR.ValueChanged, GainGR.ValueChanged, GainBR.ValueChanged, SatR.ValueChanged, ContR.ValueChanged, SemiAutoRR.ValueChanged, SemiAutoGR.ValueChanged, SemiAutoBR.ValueChanged, LumR.ValueChanged
         ' Numeric boxes push their values to the trackbars, and trackbar scrolling pushes them
-        ' back through MAJ_ValeursOnglet4TrackBar.
+        ' back through MAJ_ValeursOnglet4TrackBar. Not before the form is up: Load calls it itself.
+        If Not Initialized Then Exit Sub
         MAJ_ValeursOnglet4()
     End Sub
 

@@ -111,7 +111,9 @@ Partial Public Class StudioTransfert
                 ApplicationProcessApercu.Kill()
             End If
         End If
-        Application.Exit()
+        ' Application.Exit raises FormClosing again (ApplicationExitCall): under Mono, calling it
+        ' once more from there never ends.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
 
     End Sub
 

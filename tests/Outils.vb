@@ -1,0 +1,95 @@
+' Outils des tests : le formulaire tel que My.Application le crée, l'attente, et les réponses aux boîtes modales données par un minuteur.
+Imports System.IO
+Imports SOLRIVEL
+
+Module Outils
+
+    Public ReadOnly Travail As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "StudioTransfert")
+    Public ReadOnly Film As String = Path.Combine(Application.StartupPath, "data", "bobine.avi")
+
+    ' L'instance par défaut, celle que OnCreateMainForm donne à My.Application et que VD_link emploie.
+    Function Formulaire() As StudioTransfert
+        Dim F As StudioTransfert = SOLRIVEL.My.MyProject.Forms.StudioTransfert
+        If Not F.Visible Then
+            F.Show()
+            F.Activate()
+            Assert.True(Attendre(Function() VD_link.Initialized), "le formulaire n'est pas activé")
+        End If
+        Return F
+    End Function
+
+    Sub Pomper(ByVal Millisecondes As Integer)
+        Dim Fin As Date = Now.AddMilliseconds(Millisecondes)
+        Do While Now < Fin
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    Function Attendre(ByVal Condition As Func(Of Boolean), Optional ByVal Secondes As Integer = 10) As Boolean
+        Dim Fin As Date = Now.AddSeconds(Secondes)
+        Do Until Condition()
+            If Now > Fin Then Return False
+            Pomper(50)
+        Loop
+        Return True
+    End Function
+
+    ' Lance Action ; chaque boîte de message qui s'ouvre pendant ce temps est lue puis reçoit Reponse
+    ' (ou son seul bouton). Rend les textes lus, titre et message.
+    Function Repondre(ByVal Reponse As DialogResult, ByVal Action As Action) As List(Of String)
+        Dim Messages As New List(Of String)
+        Dim Minuteur As New Timer With {.Interval = 100}
+        AddHandler Minuteur.Tick, Sub()
+                                      For Each Boite As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                          Dim Texte = Boite.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                          If Texte Is Nothing Or Not Boite.Visible Then Continue For
+                                          Messages.Add(Boite.Text & " : " & CStr(Texte.GetValue(Boite)))
+                                          Dim Boutons = Boite.Controls.OfType(Of Button).ToList()
+                                          Dim Bouton = Boutons.FirstOrDefault(Function(B) B.DialogResult = Reponse)
+                                          If Bouton Is Nothing Then Bouton = Boutons.First()
+                                          Bouton.PerformClick()
+                                      Next
+                                  End Sub
+        Minuteur.Start()
+        Try
+            Action()
+        Finally
+            Minuteur.Stop()
+            Minuteur.Dispose()
+        End Try
+        Return Messages
+    End Function
+
+    Function Ligne(ByVal Fichier As String, ByVal Nom As String) As String
+        Return File.ReadAllLines(Path.Combine(Travail, Fichier)).FirstOrDefault(Function(L) L.StartsWith("Global " & Nom & " ="))
+    End Function
+
+    ' Après le dernier test : l'aperçu lancé par le programme ne doit pas survivre au lanceur.
+    Sub Fin()
+        Dim Apercu As Process = VD_link.ApplicationProcessApercu
+        If Apercu IsNot Nothing AndAlso Not Apercu.HasExited Then Apercu.Kill()
+    End Sub
+
+End Module
+
+' Marque une méthode de test pour le lanceur.
+<AttributeUsage(AttributeTargets.Method)>
+Public Class FactAttribute
+    Inherits Attribute
+End Class
+
+Public Module Assert
+    Sub [True](ByVal Condition As Boolean, Optional ByVal Message As String = "faux")
+        If Not Condition Then Throw New Exception(Message)
+    End Sub
+    Sub [False](ByVal Condition As Boolean, Optional ByVal Message As String = "vrai")
+        [True](Not Condition, Message)
+    End Sub
+    Sub Equal(ByVal Attendu As Object, ByVal Obtenu As Object)
+        [True](Object.Equals(Attendu, Obtenu), "attendu <" & CStr(Attendu) & ">, obtenu <" & CStr(Obtenu) & ">")
+    End Sub
+    Sub Contains(ByVal Attendu As String, ByVal Texte As String)
+        [True](Texte IsNot Nothing AndAlso Texte.Contains(Attendu), "<" & Attendu & "> absent de <" & Texte & ">")
+    End Sub
+End Module
