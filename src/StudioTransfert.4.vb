@@ -208,6 +208,12 @@ Partial Public Class StudioTransfert
         ApercuSauvegarde("Changement d'index")
     End Sub
 
+    Private Sub CB_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBArgentiqueVideo.SelectedValueChanged, CBAudio.SelectedValueChanged, CBCompression.SelectedValueChanged, CBCorrectionCouleurs.SelectedValueChanged, CBCouleur.SelectedValueChanged, CBFormatImage.SelectedValueChanged, CBInterpolation.SelectedValueChanged, CBPasses.SelectedValueChanged, CBRecadre.SelectedValueChanged, CBRedresse.SelectedValueChanged, CBRestaure.SelectedValueChanged, CBTraitement.SelectedValueChanged, CBType.SelectedValueChanged, CBVfilm.SelectedValueChanged, CBVtv.SelectedValueChanged
+        ' Under Mono a DropDownList combo raises no TextChanged, so its "Text" binding is written
+        ' here, before SelectedIndexChanged, whose handlers read the setting. A cleared list is skipped.
+        If sender.SelectedIndex <> -1 Then sender.DataBindings("Text").WriteValue()
+    End Sub
+
     Private Sub MAJ_ValeursOnglet5()
 
         TBStabilisation.Text = My.Settings.Stabilisation
