@@ -175,7 +175,7 @@ Partial Public Class StudioTransfert
 
     End Sub
 
-    Private Sub TBRepertoireResultat_Click()
+    Private Sub TBRepertoireResultat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBRepertoireResultat.Click
 
         If FolderBrowserDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             ' A trailing backslash is appended so that file names can be concatenated directly

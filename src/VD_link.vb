@@ -522,8 +522,9 @@ Module VD_link
 
     Public Function ExtractFileName(ByVal sFullPath As String) As String
 
-        ' Only "\" counts as a separator. Returns "" when there is no backslash or the path ends
-        ' with one.
+        ' "\" and "/" both count as separators. Returns "" when there is no separator or the path
+        ' ends with one.
+        sFullPath = Replace(sFullPath, "/", "\")
         If InStr(sFullPath, "\") = 0 Or Microsoft.VisualBasic.Right(sFullPath, 1) = "\" Then
             ExtractFileName = ""
         Else

@@ -61,6 +61,32 @@ Module Outils
         Return Messages
     End Function
 
+    ' Un clic de l'utilisateur sur le contrôle.
+    Sub Cliquer(ByVal Controle As Control)
+        Controle.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Controle, {EventArgs.Empty})
+    End Sub
+
+    ' Lance Action ; la boîte de choix de fichier qui s'ouvre reçoit Chemin dans « File name » puis Open ;
+    ' celle de choix de dossier, OK sur le dossier déjà sélectionné.
+    Sub Choisir(ByVal Chemin As String, ByVal Action As Action)
+        Dim Minuteur As New Timer With {.Interval = 200}
+        AddHandler Minuteur.Tick, Sub()
+                                      For Each Boite As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                          If Not Boite.GetType().FullName.EndsWith("DialogForm") Or Not Boite.Visible Then Continue For
+                                          Dim Nom = Boite.Controls.OfType(Of ComboBox).FirstOrDefault(Function(C) C.GetType() Is GetType(ComboBox) And C.DropDownStyle = ComboBoxStyle.DropDown)
+                                          If Nom IsNot Nothing Then Nom.Text = Chemin
+                                          Boite.Controls.OfType(Of Button).First(Function(B) B.Text = "Open" Or B.Text = "OK").PerformClick()
+                                      Next
+                                  End Sub
+        Minuteur.Start()
+        Try
+            Action()
+        Finally
+            Minuteur.Stop()
+            Minuteur.Dispose()
+        End Try
+    End Sub
+
     Function Ligne(ByVal Fichier As String, ByVal Nom As String) As String
         Return File.ReadAllLines(Path.Combine(Travail, Fichier)).FirstOrDefault(Function(L) L.StartsWith("Global " & Nom & " ="))
     End Function

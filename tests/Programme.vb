@@ -8,7 +8,8 @@ Module Programme
     Sub Main(ByVal Arguments() As String)
         Dim Reussis, Echoues As Integer
         Console.OutputEncoding = New Text.UTF8Encoding(False)
-        For Each Classe In GetType(Programme).Assembly.GetTypes().OrderBy(Function(T) T.Name)
+        ' Le démarrage ouvre le formulaire, la fermeture le ferme : l'un passe en premier, l'autre en dernier.
+        For Each Classe In GetType(Programme).Assembly.GetTypes().OrderBy(Function(T) If(T.Name = "Demarrage", 0, If(T.Name = "Fermeture", 2, 1))).ThenBy(Function(T) T.Name)
             For Each Methode In Classe.GetMethods(BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
                 If Methode.GetCustomAttributes(GetType(FactAttribute), False).Length = 0 Then Continue For
                 If Arguments.Length > 0 AndAlso Not (Classe.Name & "." & Methode.Name).Contains(Arguments(0)) Then Continue For
