@@ -135,14 +135,14 @@ Partial Public Class StudioTransfert
 
     ''' <summary>
     ''' These five fields have no As clause, so they are typed Object and every use of them is late
-    ''' bound. This compiles only with Option Strict Off. Until something assigns them they hold
-    ''' Nothing. A member access on them then throws at run time, not at compile time.
+    ''' bound. This compiles only with Option Strict Off. They hold the x of the colour tab's five
+    ''' columns, as the designer places them: labels, preset, final, trackbar and N button.
     ''' </summary>
-    Dim PosLabel
-    Dim PosP
-    Dim PosR
-    Dim PosTrack
-    Dim PosN
+    Dim PosLabel = 10
+    Dim PosP = 74
+    Dim PosR = 126
+    Dim PosTrack = 176
+    Dim PosN = 335
     ''' <summary>
     ''' This String starts as Nothing, not as an empty string. The Visual Basic = and &lt;&gt;
     ''' operators treat Nothing as equal to "". Calling .Length or .Equals on it before it is
