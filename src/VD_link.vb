@@ -190,8 +190,8 @@ Module VD_link
         ' places the current user configuration beside the output file.
         FichierConfig = SOLRIVEL.VD_link.FichierConfig
 
-        My.Computer.FileSystem.CopyFile(FichierConfig, FichierConfigFinal, _
-                Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs)
+        ' Mono's CopyFile with a UIOption copies a directory instead: the overwrite form is used.
+        My.Computer.FileSystem.CopyFile(FichierConfig, FichierConfigFinal, True)
 
         Dim p As Process = Nothing
 
@@ -563,9 +563,12 @@ Module VD_link
 #Region "Modification de la base de registres"
     Function FichierConfig()
 
-        ' PerUserRoamingAndLocal gives the user.config path that holds My.Settings.
+        ' PerUserRoamingAndLocal gives the user.config path that holds My.Settings. Under Mono the
+        ' settings provider keeps its own file, which it names in UserLocalFullPath.
         Dim Chemin = System.Configuration.ConfigurationManager.OpenExeConfiguration( _
         System.Configuration.ConfigurationUserLevel.PerUserRoamingAndLocal).FilePath
+        Dim Mono As Type = Type.GetType("System.Configuration.CustomizableFileSettingsProvider, System, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089")
+        If Mono IsNot Nothing Then Chemin = Mono.GetProperty("UserLocalFullPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
         FichierConfig = Chemin
     End Function
 
@@ -617,8 +620,7 @@ Module VD_link
         Canal.Close()
 
         FichierEcriture = FichierConfig()
-        My.Computer.FileSystem.CopyFile(FichierThread, FichierEcriture, _
-        Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs)
+        My.Computer.FileSystem.CopyFile(FichierThread, FichierEcriture, True)
 
         Return CopieFichierConfig
     End Function
