@@ -40,4 +40,28 @@ Public Class Couleurs
         Assert.Equal(2.5D, F.SemiAutoGP.Value)
     End Sub
 
+    <Fact>
+    Public Sub LesBoutonsRemettentAuNeutreEtRecopientLeReglageFinal()
+        Dim F = Formulaire()
+        F.OngletsST.SelectedTab = F.TabPage4
+        Repondre(DialogResult.No, Sub() F.CBCorrectionCouleurs.SelectedItem = "2-Correction manuelle")
+        F.GammaRR.Value = 2.5D
+        F.DecalGR.Value = -40D
+        Cliquer(F.GammaRR_R)
+        Cliquer(F.DecalGR_R)
+        Assert.Equal("1 100 0 0", F.GammaRR.Value & " " & F.GammaRR_TrackBar.Value & " " & F.DecalGR.Value & " " & F.DecalGR_TrackBar.Value)
+        F.GainBP.Value = 2D
+        F.SemiAutoBP.Value = 2D
+        F.SatP.Value = 1.5D
+        Repondre(DialogResult.Yes, Sub() Cliquer(F.Neutre_P))
+        Assert.Equal("1 2 1", F.GainBP.Value & " " & F.SemiAutoBP.Value & " " & F.SatP.Value)
+        F.GammaGR.Value = 2D
+        F.SemiAutoBR.Value = 3D
+        F.LumR.Value = 20D
+        Repondre(DialogResult.Yes, Sub() Cliquer(F.Recopie))
+        Assert.Equal("2 3 20", F.GammaGP.Value & " " & F.SemiAutoBP.Value & " " & F.LumP.Value)
+        Repondre(DialogResult.Yes, Sub() Cliquer(F.Neutre_R))
+        Assert.Equal("1 3 0", F.GammaGR.Value & " " & F.SemiAutoBR.Value & " " & F.LumR.Value)
+    End Sub
+
 End Class

@@ -13,4 +13,13 @@ Public Class Demarrage
         Assert.Equal(Screen.PrimaryScreen.WorkingArea.Width \ 2, F.Left)
     End Sub
 
+    <Fact>
+    Public Sub UnAviSynthSansMultithreadingEstSignale()
+        Dim Petit = Path.GetTempFileName()
+        File.WriteAllBytes(Petit, New Byte(999) {})
+        Assert.Contains("bibliothèque MultiThread d'AviSynth", Repondre(DialogResult.OK, Sub() VD_link.ControleAviSynthMT(Petit)).Single())
+        File.WriteAllBytes(Petit, New Byte(999999) {})
+        Assert.Equal(0, Repondre(DialogResult.OK, Sub() VD_link.ControleAviSynthMT(Petit)).Count)
+    End Sub
+
 End Class

@@ -61,9 +61,13 @@ Module Outils
         Return Messages
     End Function
 
-    ' Un clic de l'utilisateur sur le contrôle.
+    ' L'événement que l'utilisateur déclenche sur le contrôle (OnClick, OnLeave, OnScroll...).
+    Sub Declencher(ByVal Controle As Control, ByVal Methode As String, ByVal Arguments As EventArgs)
+        Controle.GetType().GetMethod(Methode, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Controle, {Arguments})
+    End Sub
+
     Sub Cliquer(ByVal Controle As Control)
-        Controle.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Controle, {EventArgs.Empty})
+        Declencher(Controle, "OnClick", EventArgs.Empty)
     End Sub
 
     ' Lance Action ; la boîte de choix de fichier qui s'ouvre reçoit Chemin dans « File name » puis Open ;
