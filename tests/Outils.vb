@@ -35,20 +35,12 @@ Module Outils
         Return True
     End Function
 
-    ' Lance Action ; chaque boîte de message qui s'ouvre pendant ce temps est lue puis reçoit Reponse
-    ' (ou son seul bouton). Rend les textes lus, titre et message.
-    Function Repondre(ByVal Reponse As DialogResult, ByVal Action As Action) As List(Of String)
-        Dim Messages As New List(Of String)
+    ' Lance Action ; pendant ce temps, chaque fenêtre modale qui s'ouvre (boîte de message ou de choix) passe par Traiter.
+    Sub Pendant(ByVal Action As Action, ByVal Traiter As Action(Of Form))
         Dim Minuteur As New Timer With {.Interval = 100}
         AddHandler Minuteur.Tick, Sub()
                                       For Each Boite As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                          Dim Texte = Boite.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                          If Texte Is Nothing Or Not Boite.Visible Then Continue For
-                                          Messages.Add(Boite.Text & " : " & CStr(Texte.GetValue(Boite)))
-                                          Dim Boutons = Boite.Controls.OfType(Of Button).ToList()
-                                          Dim Bouton = Boutons.FirstOrDefault(Function(B) B.DialogResult = Reponse)
-                                          If Bouton Is Nothing Then Bouton = Boutons.First()
-                                          Bouton.PerformClick()
+                                          If Boite.Visible And Not TypeOf Boite Is StudioTransfert Then Traiter(Boite)
                                       Next
                                   End Sub
         Minuteur.Start()
@@ -58,8 +50,34 @@ Module Outils
             Minuteur.Stop()
             Minuteur.Dispose()
         End Try
+    End Sub
+
+    ' Chaque boîte de message ouverte pendant Action est lue puis reçoit Reponse (ou son seul bouton).
+    ' Rend les textes lus, titre et message.
+    Function Repondre(ByVal Reponse As DialogResult, ByVal Action As Action) As List(Of String)
+        Dim Messages As New List(Of String)
+        Pendant(Action, Sub(Boite)
+                            Dim Texte = Boite.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                            If Texte Is Nothing Then Exit Sub
+                            Messages.Add(Boite.Text & " : " & CStr(Texte.GetValue(Boite)))
+                            Dim Boutons = Boite.Controls.OfType(Of Button).ToList()
+                            Dim Bouton = Boutons.FirstOrDefault(Function(B) B.DialogResult = Reponse)
+                            If Bouton Is Nothing Then Bouton = Boutons.First()
+                            Bouton.PerformClick()
+                        End Sub)
         Return Messages
     End Function
+
+    ' La boîte de choix de fichier ouverte pendant Action reçoit Chemin dans « File name » puis Open ;
+    ' celle de choix de dossier, OK sur le dossier déjà sélectionné.
+    Sub Choisir(ByVal Chemin As String, ByVal Action As Action)
+        Pendant(Action, Sub(Boite)
+                            If Not Boite.GetType().FullName.EndsWith("DialogForm") Then Exit Sub
+                            Dim Nom = Boite.Controls.OfType(Of ComboBox).FirstOrDefault(Function(C) C.GetType() Is GetType(ComboBox) And C.DropDownStyle = ComboBoxStyle.DropDown)
+                            If Nom IsNot Nothing Then Nom.Text = Chemin
+                            Boite.Controls.OfType(Of Button).First(Function(B) B.Text = "Open" Or B.Text = "OK").PerformClick()
+                        End Sub)
+    End Sub
 
     ' L'événement que l'utilisateur déclenche sur le contrôle (OnClick, OnLeave, OnScroll...).
     Sub Declencher(ByVal Controle As Control, ByVal Methode As String, ByVal Arguments As EventArgs)
@@ -68,27 +86,6 @@ Module Outils
 
     Sub Cliquer(ByVal Controle As Control)
         Declencher(Controle, "OnClick", EventArgs.Empty)
-    End Sub
-
-    ' Lance Action ; la boîte de choix de fichier qui s'ouvre reçoit Chemin dans « File name » puis Open ;
-    ' celle de choix de dossier, OK sur le dossier déjà sélectionné.
-    Sub Choisir(ByVal Chemin As String, ByVal Action As Action)
-        Dim Minuteur As New Timer With {.Interval = 200}
-        AddHandler Minuteur.Tick, Sub()
-                                      For Each Boite As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                          If Not Boite.GetType().FullName.EndsWith("DialogForm") Or Not Boite.Visible Then Continue For
-                                          Dim Nom = Boite.Controls.OfType(Of ComboBox).FirstOrDefault(Function(C) C.GetType() Is GetType(ComboBox) And C.DropDownStyle = ComboBoxStyle.DropDown)
-                                          If Nom IsNot Nothing Then Nom.Text = Chemin
-                                          Boite.Controls.OfType(Of Button).First(Function(B) B.Text = "Open" Or B.Text = "OK").PerformClick()
-                                      Next
-                                  End Sub
-        Minuteur.Start()
-        Try
-            Action()
-        Finally
-            Minuteur.Stop()
-            Minuteur.Dispose()
-        End Try
     End Sub
 
     Function Ligne(ByVal Fichier As String, ByVal Nom As String) As String
