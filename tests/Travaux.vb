@@ -4,19 +4,25 @@ Imports SOLRIVEL
 ' Les travaux que le programme confie à VirtualDub : aperçu, analyse de l'entrelacement, marges, traitement, fermeture.
 Public Class Travaux
 
-    ' Le film de tests/data choisi dans la boîte du premier chemin, comme le ferait l'utilisateur.
+    ' Le film de tests/data choisi dans la boîte du premier chemin, comme le ferait l'utilisateur, et son aperçu en cours.
+    ' Le programme arrête l'aperçu d'avant sans attendre sa fin : s'il n'a pu le relancer, l'utilisateur clique APERCU.
     Shared Function AvecLeFilm() As StudioTransfert
         Dim F = Formulaire()
         If F.TBFichBrut.Text <> Film Then Choisir(Film, Sub() Cliquer(F.TBFichBrut))
+        Pomper(1000)
+        If VD_link.ApplicationProcessApercu Is Nothing OrElse VD_link.ApplicationProcessApercu.HasExited Then Cliquer(F.BTApercuSauv)
+        Assert.True(Attendre(Function() Not VD_link.ApplicationProcessApercu.HasExited), "pas d'aperçu en cours")
         Return F
     End Function
 
     <Fact>
     Public Sub LApercuRemplitLesDeuxPanneauxDuClip()
         Dim F = AvecLeFilm()
-        Assert.True(Attendre(Function() F.TBParamImagesClip.Text = "3"), "images : " & F.TBParamImagesClip.Text)
+        F.OngletsST.SelectedTab = F.TabPage2
+        F.CBArgentiqueVideo.SelectedItem = "1-Argentique dans le flux"
+        F.CBVfilm.SelectedItem = "18"
+        Assert.True(Attendre(Function() F.TBParamVitesseCapteur.Text = "18,00 images/s" And F.TBParamImagesClip.Text = "3"), "clip : " & F.TBParamVitesseCapteur.Text & " " & F.TBParamImagesClip.Text)
         F.OngletsST.SelectedTab = F.TabPage3
-        Pomper(2500)
         Assert.Equal("bobine.avi", F.TBParamNomClip2.Text)
         Assert.Equal("0,03 Mo", F.TBParamTailleClip2.Text)
         Assert.Equal("18,00 images/s", F.TBParamVitesseCapteur2.Text)
@@ -84,7 +90,6 @@ Public Class Fermeture
     Public Sub FermerLaFenetreArreteLApercu()
         Dim F = Travaux.AvecLeFilm()
         Dim Apercu As Process = VD_link.ApplicationProcessApercu
-        Assert.True(Apercu IsNot Nothing AndAlso Not Apercu.HasExited, "pas d'aperçu en cours")
         F.Close()
         Assert.True(Attendre(Function() Apercu.HasExited), "l'aperçu tourne encore")
         Assert.False(F.Visible)

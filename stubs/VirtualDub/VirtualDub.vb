@@ -54,28 +54,38 @@ Module VirtualDub
         Dim Version As Date = Date.MinValue
         Do
             If File.Exists(FichierST) AndAlso File.GetLastWriteTimeUtc(FichierST) <> Version Then
-                Version = File.GetLastWriteTimeUtc(FichierST)
-                Dim Parametres = LectureINI(FichierST)
+                ' StudioTransfert.ini peut être réécrit ou effacé pendant la lecture : on reprend au tour suivant.
                 Try
-                    Film = New FilmAVI(Parametre(Parametres, "FichierBrut"))
-                Catch
+                    Version = File.GetLastWriteTimeUtc(FichierST)
+                    Film = EcritureClip(Film, LectureINI(FichierST))
+                Catch ex As IOException
+                    Version = Date.MinValue
                 End Try
-                Dim Lignes = LignesINI("Clip.ini").FindAll(Function(L) L.StartsWith("Global Auto"))
-                ' Un film argentique a été tourné à Vfilm images/s ; une vidéo, à la cadence de sa capture.
-                Dim VCapteur As Double = Film.Cadence
-                If Parametre(Parametres, "ArgentiqueVideo") <> "4" And Val(Parametre(Parametres, "Vfilm")) > 0 Then VCapteur = Val(Parametre(Parametres, "Vfilm"))
-                Lignes.InsertRange(0, New String() {
-                    "Global VCapteurClip = " & Str(VCapteur).Trim,
-                    "Global VCaptureClip = " & Str(Film.Cadence).Trim,
-                    "Global NbImages = " & Film.NbImages,
-                    "Global HauteurClip = " & Film.Hauteur,
-                    "Global LargeurClip = " & Film.Largeur,
-                    "Global MemoireMaxi = " & MemoireMaxi()})
-                EcritureINI("Clip.ini", Lignes)
             End If
             Threading.Thread.Sleep(300)
         Loop
     End Sub
+
+    ' Clip.ini pour le film que StudioTransfert.ini nomme (ou le précédent, s'il est illisible) ; les marges automatiques restent.
+    Function EcritureClip(ByVal Film As FilmAVI, ByVal Parametres As Dictionary(Of String, String)) As FilmAVI
+        Try
+            Film = New FilmAVI(Parametre(Parametres, "FichierBrut"))
+        Catch
+        End Try
+        Dim Lignes = LignesINI("Clip.ini").FindAll(Function(L) L.StartsWith("Global Auto"))
+        ' Un film argentique a été tourné à Vfilm images/s ; une vidéo, à la cadence de sa capture.
+        Dim VCapteur As Double = Film.Cadence
+        If Parametre(Parametres, "ArgentiqueVideo") <> "4" And Val(Parametre(Parametres, "Vfilm")) > 0 Then VCapteur = Val(Parametre(Parametres, "Vfilm"))
+        Lignes.InsertRange(0, New String() {
+            "Global VCapteurClip = " & Str(VCapteur).Trim,
+            "Global VCaptureClip = " & Str(Film.Cadence).Trim,
+            "Global NbImages = " & Film.NbImages,
+            "Global HauteurClip = " & Film.Hauteur,
+            "Global LargeurClip = " & Film.Largeur,
+            "Global MemoireMaxi = " & MemoireMaxi()})
+        EcritureINI("Clip.ini", Lignes)
+        Return Film
+    End Function
 
     ' Traitement : passe 1, lecture du film entier ; passe 2, écriture du film final dans le répertoire des résultats.
     Function Traitement(ByVal Film As FilmAVI, ByVal Parametres As Dictionary(Of String, String)) As Integer
