@@ -8,7 +8,7 @@ Public Class Travaux
     ' Le programme arrête l'aperçu d'avant sans attendre sa fin : s'il n'a pu le relancer, l'utilisateur clique APERCU.
     Shared Function AvecLeFilm() As StudioTransfert
         Dim F = Formulaire()
-        If F.TBFichBrut.Text <> Film Then Choisir(Film, Sub() Cliquer(F.TBFichBrut))
+        If F.TBFichBrut.Text <> Film Or SOLRIVEL.My.MySettings.Default.FichierBrut <> Film Then Choisir(Film, Sub() Cliquer(F.TBFichBrut))
         Pomper(1000)
         If VD_link.ApplicationProcessApercu Is Nothing OrElse VD_link.ApplicationProcessApercu.HasExited Then Cliquer(F.BTApercuSauv)
         Assert.True(Attendre(Function() Not VD_link.ApplicationProcessApercu.HasExited), "pas d'aperçu en cours")
