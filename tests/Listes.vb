@@ -12,9 +12,7 @@ Public Class Listes
         Assert.Equal("Global DenomVtv = 1001", Ligne("StudioTransfert.ini", "DenomVtv"))
         F.CBCouleur.SelectedItem = "2-N & B"
         F.CBArgentiqueVideo.SelectedItem = "4-Video"
-        For Each Attendu In {"Vfilm = 25", "Couleur = 1", "Audio = 2", "Redresse = 4", "Passe = 0", "Methode = 2"}
-            Assert.Equal("Global " & Attendu, Ligne("StudioTransfert.ini", Attendu.Split(" "c)(0)))
-        Next
+        IniContient("Vfilm = 25", "Couleur = 1", "Audio = 2", "Redresse = 4", "Passe = 0", "Methode = 2")
         Assert.False(F.CBPasses.Enabled)
         F.CBArgentiqueVideo.SelectedItem = "1-Argentique dans le flux"
         Assert.True(F.CBPasses.Enabled)

@@ -11,9 +11,7 @@ Public Class Onglets
         F.CBRedresse.SelectedItem = "2-Horizontal"
         F.CBFormatImage.SelectedItem = "3-1280x720 (HD 720p)"
         F.CBRestaure.SelectedItem = "4-NTSC 4:3"
-        For Each Attendu In {"Redresse = 2", "FormatImage = 3", "Restaure = 4"}
-            Assert.Equal("Global " & Attendu, Ligne("StudioTransfert.ini", Attendu.Split(" "c)(0)))
-        Next
+        IniContient("Redresse = 2", "FormatImage = 3", "Restaure = 4")
         Dim Coche = F.CBCinemascope.Checked
         Cliquer(F.CBCinemascope)
         Assert.Equal(Not Coche, F.TBCinemascope.Enabled)

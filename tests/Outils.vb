@@ -92,6 +92,13 @@ Module Outils
         Return File.ReadAllLines(Path.Combine(Travail, Fichier)).FirstOrDefault(Function(L) L.StartsWith("Global " & Nom & " ="))
     End Function
 
+    ' Chaque "Nom = valeur" est une ligne "Global Nom = valeur" de StudioTransfert.ini.
+    Sub IniContient(ByVal ParamArray Attendus() As String)
+        For Each Attendu In Attendus
+            Assert.Equal("Global " & Attendu, Ligne("StudioTransfert.ini", Attendu.Split(" "c)(0)))
+        Next
+    End Sub
+
     ' Après le dernier test : l'aperçu lancé par le programme ne doit pas survivre au lanceur.
     Sub Fin()
         Dim Apercu As Process = VD_link.ApplicationProcessApercu
