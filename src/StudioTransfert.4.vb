@@ -46,6 +46,11 @@ Partial Public Class StudioTransfert
         ' Pressing Enter anywhere on the form triggers the preview button.
         Me.AcceptButton = BTApercuSauv
 
+        ' The number boxes bound on "Text" keep their setting when emptied (see TB_Parse).
+        For Each TB As TextBox In {TBHaut, TBBas, TBGauche, TBDroite, TBMemMax, TBDecalageAudio, TBCinemascope}
+            AddHandler TB.DataBindings("Text").Parse, AddressOf TB_Parse
+        Next
+
         Call AfficheDoc() ' Affiche la documentation
 
         ' The CinemaScope value box is editable only while CinemaScope is enabled in the settings.
@@ -212,6 +217,12 @@ Partial Public Class StudioTransfert
         ' Under Mono a DropDownList combo raises no TextChanged, so its "Text" binding is written
         ' here, before SelectedIndexChanged, whose handlers read the setting. A cleared list is skipped.
         If sender.SelectedIndex <> -1 Then sender.DataBindings("Text").WriteValue()
+    End Sub
+
+    Private Sub TB_Parse(ByVal sender As System.Object, ByVal e As ConvertEventArgs)
+        ' Under Mono a "Text" binding to a number throws when its box is emptied, and the program ends;
+        ' .NET Framework keeps the failed parse to itself. An empty box gives back the setting's own value.
+        If e.Value = "" Then e.Value = My.Settings(sender.BindingMemberInfo.BindingField)
     End Sub
 
     Private Sub MAJ_ValeursOnglet5()

@@ -24,6 +24,18 @@ Public Class Onglets
     End Sub
 
     <Fact>
+    Public Sub UneCaseDeNombreVideeGardeSonReglage()
+        Dim F = Formulaire()
+        F.OngletsST.SelectedTab = F.TabPage3
+        Dim Reglages = SOLRIVEL.My.MySettings.Default, Haut = Reglages.Haut, Memoire = Reglages.MemMax
+        F.TBHaut.Text = ""
+        F.TBMemMax.Text = ""
+        Assert.Equal(Haut & " " & Memoire, Reglages.Haut & " " & Reglages.MemMax)
+        F.TBHaut.Text = CStr(Haut + 2)
+        Assert.Equal(Haut + 2, Reglages.Haut)
+    End Sub
+
+    <Fact>
     Public Sub LOnglet5ControleSesValeurs()
         Dim F = Travaux.AvecLeFilm()
         Assert.True(Attendre(Function() F.TBParamImagesClip.Text = "3"))
