@@ -582,7 +582,7 @@ Partial Class StudioTransfert
 		Me.DecalBR_TrackBar.SmallChange = 5
 		Me.DecalBR_TrackBar.TabIndex = 70
 		Me.DecalBR_TrackBar.Text = "1"
-		Me.DecalBR_TrackBar.TickFrequency = 2500
+		Me.DecalBR_TrackBar.TickFrequency = 25
 		Me.LabelCont.AutoSize = True
 		Me.LabelCont.Location = New System.Drawing.Point(10, 166)
 		Me.LabelCont.Name = "LabelCont"

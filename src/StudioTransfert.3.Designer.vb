@@ -340,7 +340,7 @@ Partial Class StudioTransfert
         Me.DecalGR_TrackBar.SmallChange = 5
         Me.DecalGR_TrackBar.TabIndex = 58
         Me.DecalGR_TrackBar.Text = "1"
-        Me.DecalGR_TrackBar.TickFrequency = 2500
+        Me.DecalGR_TrackBar.TickFrequency = 25
         '
         'DecalRR_TrackBar
         '

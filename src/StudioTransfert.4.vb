@@ -221,8 +221,9 @@ Partial Public Class StudioTransfert
 
     Private Sub TB_Parse(ByVal sender As System.Object, ByVal e As ConvertEventArgs)
         ' Under Mono a "Text" binding to a number throws when its box is emptied, and the program ends;
-        ' .NET Framework keeps the failed parse to itself. An empty box gives back the setting's own value.
-        If e.Value = "" Then e.Value = My.Settings(sender.BindingMemberInfo.BindingField)
+        ' .NET Framework keeps the failed parse to itself. An empty box, or a text that is not yet a number
+        ' (a lone comma in the ratio), gives back the setting's own value.
+        If Not IsNumeric(e.Value) Then e.Value = My.Settings(sender.BindingMemberInfo.BindingField)
     End Sub
 
     Private Sub MAJ_ValeursOnglet5()

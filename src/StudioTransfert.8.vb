@@ -124,16 +124,16 @@ Partial Public Class StudioTransfert
 
     ' Chiffres seulement
     Private Sub TB_ChiffresKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TBCinemascope.KeyPress, TBHaut.KeyPress, TBGauche.KeyPress, TBDroite.KeyPress, TBBas.KeyPress, TBDebut.KeyPress, TBFin.KeyPress, TBDecalageAudio.KeyPress
-        ' Only digits and control keys such as Backspace get through. Every other key is
-        ' swallowed.
-        If Not (Char.IsNumber(e.KeyChar) Or Char.IsControl(e.KeyChar)) Then
+        ' Only digits and control keys such as Backspace get through, and the decimal comma of the
+        ' CinemaScope ratio. Every other key is swallowed.
+        If Not (Char.IsNumber(e.KeyChar) Or Char.IsControl(e.KeyChar) Or (sender Is TBCinemascope And e.KeyChar = ","c)) Then
             e.Handled = 1
         End If
     End Sub
 
-    Private Sub TBCinemascope_Leave(sender As Object, e As EventArgs) Handles TBCinemascope.KeyPress, TBCinemascope.Leave
+    Private Sub TBCinemascope_Leave(sender As Object, e As EventArgs) Handles TBCinemascope.Leave
         ' Both 2 and 3 are accepted. Anything outside that range is reset to 2,39.
-        If Val(TBCinemascope.Text) < 2 Or Val(TBCinemascope.Text) > 3 Then
+        If Val(Replace(TBCinemascope.Text, ",", ".")) < 2 Or Val(Replace(TBCinemascope.Text, ",", ".")) > 3 Then
             MsgBox("Le rapport doit être compris entre 2 et 3 !", 48, "Erreur de saisie")
             TBCinemascope.Text = "2,39"
             TBCinemascope.Focus()
@@ -193,7 +193,7 @@ Partial Public Class StudioTransfert
         Dim MemMax As Double = Math.Max(256, Math.Min(Val(Mem), 2560))
         ToolTip1.SetToolTip(TBMemMax, "Mémoire à allouer aux traitements (de 256 Mo à " & Str(MemMax) & " Mo)")
         If Val(TBMemMax.Text) > MemMax Or Val(TBMemMax.Text) < 256 Then
-            MsgBox("La mémoire allouée doit être comprise entre 256 et " & Str(MemMax) & " Mo !", MsgBoxStyle.Critical + MsgBoxStyle.SystemModal + MsgBoxStyle.Question + MsgBoxStyle.MsgBoxSetForeground, "Erreur de saisie")
+            MsgBox("La mémoire allouée doit être comprise entre 256 et " & Str(MemMax) & " Mo !", MsgBoxStyle.Critical + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, "Erreur de saisie")
             ' An out-of-range value is replaced by the current upper limit.
             TBMemMax.Text = Str(MemMax)
             TBMemMax.Focus()

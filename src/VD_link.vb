@@ -456,10 +456,11 @@ Module VD_link
 
             cLigneCourante = MonCanalDeLectureParDefaut.ReadLine
         Loop
-        For R = 1 To ParamST.Count
-            My.Computer.FileSystem.WriteAllText(LitFichierSTINI, ParamST.Item(R) & vbCrLf, True, System.Text.Encoding.ASCII)
-        Next R
+        ' The file is closed before it is written again, and the first line replaces its content.
         MonCanalDeLectureParDefaut.Close()
+        For R = 1 To ParamST.Count
+            My.Computer.FileSystem.WriteAllText(LitFichierSTINI, ParamST.Item(R) & vbCrLf, R > 1, System.Text.Encoding.ASCII)
+        Next R
     End Sub
 #End Region  '------------------------------------------ Générateur du fichier Studiotransfert.ini de paramètres
 
@@ -470,6 +471,8 @@ Module VD_link
         Dim cValeurPropriete As String
         Dim cVariablePropriete As String
         Dim cTrouve As String
+        ' A file not written yet (Clip.ini before the first preview) reads like a missing name.
+        If Not System.IO.File.Exists(LitFichier) Then Return ""
         Dim MonCanalDeLectureParDefaut As System.IO.StreamReader = _
           My.Computer.FileSystem.OpenTextFileReader(LitFichier)
         cVariablePropriete = ""
@@ -633,7 +636,7 @@ Module VD_link
 
         'Crée une sous-chaine si elle n'existe pas
         If ValeurLue = "" Then
-            My.Computer.Registry.CurrentUser.CreateSubKey(SousChaine)
+            My.Computer.Registry.CurrentUser.CreateSubKey(Mid(SousChaine, InStr(SousChaine, "\") + 1)).Close()
         End If
 
         'Inscrit une nouvelle valeur et la renvoie en retour

@@ -21,6 +21,22 @@ Public Class Onglets
         F.TBCinemascope.Text = "4"
         Assert.Contains("Le rapport doit être compris entre 2 et 3 !", Repondre(DialogResult.OK, Sub() Declencher(F.TBCinemascope, "OnLeave", EventArgs.Empty)).Single())
         Assert.Equal("2,39", F.TBCinemascope.Text)
+        ' Tapé touche après touche dans la case vidée, virgule comprise : le rapport n'est contrôlé qu'en quittant la case.
+        F.TBCinemascope.Text = ""
+        Dim Taper = Function(Texte As String) Repondre(DialogResult.OK, Sub()
+                                                                            For Each Touche In Texte
+                                                                                Dim Appui As New KeyPressEventArgs(Touche)
+                                                                                Declencher(F.TBCinemascope, "OnKeyPress", Appui)
+                                                                                If Not Appui.Handled Then F.TBCinemascope.AppendText(Touche)
+                                                                            Next
+                                                                        End Sub).Count
+        Assert.Equal(0, Taper(","))
+        F.TBCinemascope.Text = ""
+        Assert.Equal(0, Taper("2,5"))
+        Assert.Equal(2.5D, SOLRIVEL.My.MySettings.Default.RapportCinemascope)
+        Assert.Equal(0, Repondre(DialogResult.OK, Sub() Declencher(F.TBCinemascope, "OnLeave", EventArgs.Empty)).Count)
+        F.TBCinemascope.Text = "3,5"
+        Assert.Equal(1, Repondre(DialogResult.OK, Sub() Declencher(F.TBCinemascope, "OnLeave", EventArgs.Empty)).Count)
     End Sub
 
     <Fact>

@@ -32,6 +32,15 @@ Public Class Regles
         Assert.Equal(" 1", VD_link.LectureFichier(Fichier, "Haut "))
         Assert.Equal("", VD_link.LectureFichier(Fichier, "Gauche"))
         Assert.Equal("", VD_link.LectureFichier(Fichier, "Droite"))
+        Assert.Equal("", VD_link.LectureFichier(Fichier & ".absent", "Haut"))
+    End Sub
+
+    <Fact>
+    Public Sub LectureSTINIReecritChaqueLigneUneFois()
+        Dim Fichier = Path.GetTempFileName()
+        File.WriteAllLines(Fichier, {"Global Haut = 1", "Global Bas = 3"})
+        Assert.Equal(2, Repondre(DialogResult.OK, Sub() VD_link.LectureSTINI(Fichier)).Count)
+        Assert.Equal("Global Haut = 1|Global Bas = 3", String.Join("|", File.ReadAllLines(Fichier)))
     End Sub
 
     <Fact>
