@@ -1,4 +1,0 @@
-Partial Public Class StudioTransfert
-    Inherits System.Windows.Forms.Form
-
-End Class
