@@ -127,14 +127,14 @@ Partial Public Class StudioTransfert
         ' Only digits and control keys such as Backspace get through, and the decimal comma of the
         ' CinemaScope ratio. Every other key is swallowed.
         If Not (Char.IsNumber(e.KeyChar) Or Char.IsControl(e.KeyChar) Or (sender Is TBCinemascope And e.KeyChar = ","c)) Then
-            e.Handled = 1
+            e.Handled = True
         End If
     End Sub
 
     Private Sub TBCinemascope_Leave(sender As Object, e As EventArgs) Handles TBCinemascope.Leave
         ' Both 2 and 3 are accepted. Anything outside that range is reset to 2,39.
         If Val(Replace(TBCinemascope.Text, ",", ".")) < 2 Or Val(Replace(TBCinemascope.Text, ",", ".")) > 3 Then
-            MsgBox("Le rapport doit être compris entre 2 et 3 !", 48, "Erreur de saisie")
+            MsgBox("Le rapport doit être compris entre 2 et 3 !", MsgBoxStyle.Exclamation, "Erreur de saisie")
             TBCinemascope.Text = "2,39"
             TBCinemascope.Focus()
         End If
@@ -145,32 +145,32 @@ Partial Public Class StudioTransfert
         ' The start frame must be strictly below the frame count, while the end frame may equal
         ' it. With 1000 frames, the start is 0 to 999 and the end is up to 1000.
         If Val(TBDebut.Text) >= Convert.ToDouble(nombreImages) Then
-            MsgBox("L'image de début doit être inférieure au nombre d'images du clip !" & Chr(13) & "Le nombre d'images du clip est de " & Str(nombreImages) & ".", 48, "Erreur de saisie")
+            MsgBox("L'image de début doit être inférieure au nombre d'images du clip !" & vbCr & "Le nombre d'images du clip est de " & Str(nombreImages) & ".", MsgBoxStyle.Exclamation, "Erreur de saisie")
             TBDebut.Text = "0"
             TBDebut.Focus()
         End If
         If Val(TBFin.Text) > Convert.ToDouble(nombreImages) Then
-            MsgBox("L'image de fin doit être inférieure au nombre d'images du clip !" & Chr(13) & "Le nombre d'images du clip est de " & Str(nombreImages) & ".", 48, "Erreur de saisie")
+            MsgBox("L'image de fin doit être inférieure au nombre d'images du clip !" & vbCr & "Le nombre d'images du clip est de " & Str(nombreImages) & ".", MsgBoxStyle.Exclamation, "Erreur de saisie")
             TBFin.Text = "0"
             TBFin.Focus()
         End If
         ' Contrôle fin>début ou fin=0
         If (Val(TBDebut.Text) > Val(TBFin.Text) And Val(TBFin.Text) <> 0) Then
-            MsgBox("L'image de fin doit être supérieure à l'image de début !" & Chr(13) & "Le nombre d'images du clip est de " & Str(nombreImages) & ".", 48, "Erreur de saisie")
+            MsgBox("L'image de fin doit être supérieure à l'image de début !" & vbCr & "Le nombre d'images du clip est de " & Str(nombreImages) & ".", MsgBoxStyle.Exclamation, "Erreur de saisie")
             TBDebut.Text = "0"
             TBFin.Text = "0"
             TBDebut.Focus()
         End If
         ' The processed range (end minus start) may not exceed the frame count.
         If (Val(TBFin.Text) - Val(TBDebut.Text) > Convert.ToDouble(nombreImages)) Then
-            MsgBox("La plage de traitement doit être inférieure ou égale au nombre d'images !" & Chr(13) & "Le nombre d'images du clip est de " & Str(nombreImages) & ".", 48, "Erreur de saisie")
+            MsgBox("La plage de traitement doit être inférieure ou égale au nombre d'images !" & vbCr & "Le nombre d'images du clip est de " & Str(nombreImages) & ".", MsgBoxStyle.Exclamation, "Erreur de saisie")
             TBDebut.Text = "0"
             TBFin.Text = "0"
             TBDebut.Focus()
         End If
         ' A start above 0 with an end of 0 is refused only while the end box has focus.
         If Val(TBDebut.Text) > 0 And Val(TBFin.Text) = 0 And TBFin.Focused Then
-            MsgBox("L'image de fin doit être supérieure à l'image de début !" & Chr(13) & "Le nombre d'images du clip est de " & Str(nombreImages) & ".", 48, "Erreur de saisie")
+            MsgBox("L'image de fin doit être supérieure à l'image de début !" & vbCr & "Le nombre d'images du clip est de " & Str(nombreImages) & ".", MsgBoxStyle.Exclamation, "Erreur de saisie")
             TBDebut.Text = "0"
             TBFin.Text = "0"
             TBDebut.Focus()

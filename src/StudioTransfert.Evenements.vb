@@ -31,7 +31,7 @@ Partial Public Class StudioTransfert
         FichierAviSynth = IIf(Environment.Is64BitOperatingSystem, Replace(FichierAviSynth.ToLower, "system32", "SysWOW64"), FichierAviSynth)
         FichierAviSynth = FichierAviSynth + "\AviSynth.dll"
         If File.Exists(FichierAviSynth) = False Then
-            MsgBox("ATTENTION : AviSynth n'est pas installé !" + Chr(13) + "Le lancement de StudioTransfert va être arrêté.", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, "Message d'erreur")
+            MsgBox("ATTENTION : AviSynth n'est pas installé !" + vbCr + "Le lancement de StudioTransfert va être arrêté.", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, "Message d'erreur")
             Me.Close()
             ' Close alone does not stop the Load handler, which would go on to touch settings and
             ' the registry. Exit ends the process here.
@@ -106,7 +106,7 @@ Partial Public Class StudioTransfert
 
             If ExtractFileExt(TBFichBrut.Text) = "ST" Then ' sélection d'un fichier de sauvegarde
                 source1 = TBFichBrut.Text
-                If MsgBox("Voulez-vous charger le fichier de paramètres " + Chr(13) + source1 + " ?" + Chr(13) + "ATTENTION : vos paramètres actuels seront écrasés !", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Confirmation") = MsgBoxResult.No Then
+                If MsgBox("Voulez-vous charger le fichier de paramètres " + vbCr + source1 + " ?" + vbCr + "ATTENTION : vos paramètres actuels seront écrasés !", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Confirmation") = MsgBoxResult.No Then
                     TBFichBrut.Text = source
                     Exit Sub
                 Else

@@ -141,8 +141,8 @@ Partial Public Class StudioTransfert
 
 #Region "Onglet 5-Couleurs"
     Private Sub Neutre_P_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Neutre_P.Click
-        ' 6 is MsgBoxResult.Yes. Any other answer leaves all values untouched.
-        If MsgBox("Voulez-vous remettre au neutre les données du Préréglage ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirmation") = 6 Then
+        ' Any answer other than Yes leaves all values untouched.
+        If MsgBox("Voulez-vous remettre au neutre les données du Préréglage ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirmation") = MsgBoxResult.Yes Then
             'Mise à jour du trackbar Couleurs
             BalanceP.Value = 0
             HistoP.Value = 0
@@ -170,7 +170,7 @@ Partial Public Class StudioTransfert
         End If
     End Sub
     Private Sub Neutre_R_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Neutre_R.Click
-        If MsgBox("Voulez-vous remettre au neutre les données du Réglage final ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirmation") = 6 Then
+        If MsgBox("Voulez-vous remettre au neutre les données du Réglage final ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirmation") = MsgBoxResult.Yes Then
             'Mise à jour du trackbar Couleurs
             BalanceR.Value = 0
             HistoR.Value = 0
@@ -196,7 +196,7 @@ Partial Public Class StudioTransfert
         End If
     End Sub
     Private Sub Recopie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Recopie.Click
-        If MsgBox("Voulez-vous recopier vos données dans le Préréglage ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirmation") = 6 Then
+        If MsgBox("Voulez-vous recopier vos données dans le Préréglage ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirmation") = MsgBoxResult.Yes Then
 
             'Mise à jour du trackbar Couleurs
             Dim RBalanceR, RHistoR, Rsat, Rcont, Rlum As Decimal

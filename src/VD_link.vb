@@ -177,7 +177,7 @@ Module VD_link
 
 
         If Not System.IO.Directory.Exists(My.MySettings.Default.RepertoireResultat) Then
-            MsgBox("Le répertoire des fichiers traités n'est pas renseigné ou est incorrect (" & My.MySettings.Default.RepertoireResultat & ") !", 0 + 48 + 0 + 0 + 0, "Anomalie sur le répertoire de traitement !")
+            MsgBox("Le répertoire des fichiers traités n'est pas renseigné ou est incorrect (" & My.MySettings.Default.RepertoireResultat & ") !", MsgBoxStyle.Exclamation, "Anomalie sur le répertoire de traitement !")
             Exit Sub
         End If
 
@@ -213,8 +213,7 @@ Module VD_link
                 MessageDeConfirmation = "en codage utilisateur ?"
         End Select
 
-        ' 4 + 32 gives Yes/No buttons with a question icon.
-        If MsgBox("Voulez-vous lancer le traitement du film " & vbCr & My.MySettings.Default.FichierBrut & vbCr & MessageDeConfirmation, 4 + 32 + 0, "Confirmation") = MsgBoxResult.No Then Exit Sub 'vbNo
+        If MsgBox("Voulez-vous lancer le traitement du film " & vbCr & My.MySettings.Default.FichierBrut & vbCr & MessageDeConfirmation, MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Confirmation") = MsgBoxResult.No Then Exit Sub 'vbNo
 
         Try
             ' The job script Traitement.jobs drives the whole encoding. The wait loop below relies
@@ -267,12 +266,11 @@ Module VD_link
             Ligne1 = "Fin du traitement." & vbCrLf & "VirtualDub n'a retourné aucune erreur." & vbCrLf & "Durée du traitement : " & Temps2 & vbCrLf & "Durée de la seconde passe : " & Temps1
         End If
 
-        ' Only exit code 0 counts as success. 4096 + 65536 make the box system-modal and bring it
-        ' to the foreground.
+        ' Only exit code 0 counts as success.
         If CodeDeSortie = 0 Then
-            MsgBox(Ligne1, 64 + 0 + 4096 + 65536, "Traitement VirtualDub terminé")
+            MsgBox(Ligne1, MsgBoxStyle.Information + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, "Traitement VirtualDub terminé")
         Else
-            MsgBox("Un incident est survenu pendant le traitement par VirtualDub !" & vbCrLf & "Le code erreur est " & Str(CodeDeSortie) & ".", 16 + 32 + 4096 + 65536, "Anomalie de traitement !")
+            MsgBox("Un incident est survenu pendant le traitement par VirtualDub !" & vbCrLf & "Le code erreur est " & Str(CodeDeSortie) & ".", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, "Anomalie de traitement !")
         End If
 
         StudioTransfert.LabelTraitement.Text = "Pas de traitement en cours."
@@ -722,7 +720,7 @@ Module VD_link
 #Region "Analyse de l'entrelacement"
     Public Sub AnalyseEntrelacement()
 
-        If MsgBox("Voulez-vous détecter automatiquement la méthode d'entrelacement du fichier ?", 4 + 32 + 0, "Confirmation") = MsgBoxResult.No Then Exit Sub 'vbNo
+        If MsgBox("Voulez-vous détecter automatiquement la méthode d'entrelacement du fichier ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Confirmation") = MsgBoxResult.No Then Exit Sub 'vbNo
         Dim FenetreOuverte As Boolean = False
 
         Try
@@ -747,7 +745,7 @@ Module VD_link
 
 #Region "Analyse du cadrage"
     Public Sub AnalyseCadrage()
-        If MsgBox("Voulez-vous rechercher automatiquement les marges de cadrage  ?", 4 + 32 + 0, "Confirmation") = MsgBoxResult.No Then Exit Sub 'vbNo
+        If MsgBox("Voulez-vous rechercher automatiquement les marges de cadrage  ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Confirmation") = MsgBoxResult.No Then Exit Sub 'vbNo
 
         Dim FenetreOuverte As Boolean = False
 
@@ -804,7 +802,7 @@ Module VD_link
                "Utiliser cette bibliothèque peut considérablement augmenter" & vbCr & _
                "les performances du logiciel si vous avez un processeur multicoeurs." & vbCr & _
                 "Pour activer cette fonctionnalité, il suffit de quitter StudioTransfert" & vbCr & _
-               "et d'exécuter le programme STMT.exe dans le répertoire " & Application.StartupPath & "\Outils\AviSynth.", 64, "Information StudioTransfert")
+               "et d'exécuter le programme STMT.exe dans le répertoire " & Application.StartupPath & "\Outils\AviSynth.", MsgBoxStyle.Information, "Information StudioTransfert")
     End Sub
 #End Region
 
