@@ -50,8 +50,7 @@ Partial Public Class StudioTransfert
         ' Size and duration are shown only for an existing file whose extension is not ST.
         ' Otherwise every clip field is blanked.
         If IO.File.Exists(TBFichBrut.Text) And ExtractFileExt(TBFichBrut.Text) <> "ST" Then
-            Dim A = New IO.FileInfo(TBFichBrut.Text)
-            Taille = A.Length
+            Taille = New IO.FileInfo(TBFichBrut.Text).Length
             ' This guard avoids dividing by zero, since Decimal division by zero throws.
             If dVCapteur <> 0 Then
                 ' The duration is in whole seconds. For example, 1500 frames at 18 images/s gives
@@ -88,7 +87,7 @@ Partial Public Class StudioTransfert
         TBParamLargeurClip2.Text = TBParamLargeurClip.Text
         TBParamImagesClip2.Text = TBParamImagesClip.Text
         ' An empty interlacing result is shown as "Indéterminé".
-        TBParamEntrelace2.Text = IIf(String.IsNullOrEmpty(TBParamEntrelace.Text) = True, "Indéterminé", TBParamEntrelace.Text)
+        TBParamEntrelace2.Text = IIf(String.IsNullOrEmpty(TBParamEntrelace.Text), "Indéterminé", TBParamEntrelace.Text)
     End Sub
 
     Private Sub BTEntrelacement_Click(sender As Object, e As EventArgs) Handles BTEntrelacement.Click
@@ -144,12 +143,12 @@ Partial Public Class StudioTransfert
         Dim nombreImages As Decimal = CDec(Val(LectureFichier(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\StudioTransfert\Clip.ini", "NbImages ")))
         ' The start frame must be strictly below the frame count, while the end frame may equal
         ' it. With 1000 frames, the start is 0 to 999 and the end is up to 1000.
-        If Val(TBDebut.Text) >= Convert.ToDouble(nombreImages) Then
+        If Val(TBDebut.Text) >= nombreImages Then
             MsgBox("L'image de début doit être inférieure au nombre d'images du clip !" & vbCr & "Le nombre d'images du clip est de " & Str(nombreImages) & ".", MsgBoxStyle.Exclamation, "Erreur de saisie")
             TBDebut.Text = "0"
             TBDebut.Focus()
         End If
-        If Val(TBFin.Text) > Convert.ToDouble(nombreImages) Then
+        If Val(TBFin.Text) > nombreImages Then
             MsgBox("L'image de fin doit être inférieure au nombre d'images du clip !" & vbCr & "Le nombre d'images du clip est de " & Str(nombreImages) & ".", MsgBoxStyle.Exclamation, "Erreur de saisie")
             TBFin.Text = "0"
             TBFin.Focus()
@@ -162,7 +161,7 @@ Partial Public Class StudioTransfert
             TBDebut.Focus()
         End If
         ' The processed range (end minus start) may not exceed the frame count.
-        If (Val(TBFin.Text) - Val(TBDebut.Text) > Convert.ToDouble(nombreImages)) Then
+        If (Val(TBFin.Text) - Val(TBDebut.Text) > nombreImages) Then
             MsgBox("La plage de traitement doit être inférieure ou égale au nombre d'images !" & vbCr & "Le nombre d'images du clip est de " & Str(nombreImages) & ".", MsgBoxStyle.Exclamation, "Erreur de saisie")
             TBDebut.Text = "0"
             TBFin.Text = "0"

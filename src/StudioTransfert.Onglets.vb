@@ -199,24 +199,12 @@ Partial Public Class StudioTransfert
         If MsgBox("Voulez-vous recopier vos données dans le Préréglage ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirmation") = MsgBoxResult.Yes Then
 
             'Mise à jour du trackbar Couleurs
-            Dim RBalanceR, RHistoR, Rsat, Rcont, Rlum As Decimal
-            ' Every final value is read before any preset control is written, so each preset field
-            ' gets the final values as they stood at confirmation.
-            RBalanceR = BalanceR.Value : RHistoR = HistoR.Value
-            Rsat = SatR.Value : Rcont = ContR.Value : Rlum = LumR.Value
-            Dim GsemiautoR, GgainR, GdecalR, GgammaR As Decimal
-            Dim RsemiautoR, RgainR, RdecalR, RgammaR As Decimal
-            Dim BsemiautoR, BgainR, BdecalR, BgammaR As Decimal
-            RsemiautoR = SemiAutoRR.Value : RgainR = GainRR.Value : RdecalR = DecalRR.Value : RgammaR = GammaRR.Value
-            GsemiautoR = SemiAutoGR.Value : GgainR = GainGR.Value : GdecalR = DecalGR.Value : GgammaR = GammaGR.Value
-            BsemiautoR = SemiAutoBR.Value : BgainR = GainBR.Value : BdecalR = DecalBR.Value : BgammaR = GammaBR.Value
-
             ' Both the semi-automatic and the manual channels are copied whatever mode is active,
             ' unlike the neutral buttons.
-            BalanceP.Value = RBalanceR : HistoP.Value = RHistoR : SatP.Value = Rsat : ContP.Value = Rcont : LumP.Value = Rlum
-            SemiAutoRP.Value = RsemiautoR : GainRP.Value = RgainR : DecalRP.Value = RdecalR : GammaRP.Value = RgammaR
-            SemiAutoGP.Value = GsemiautoR : GainGP.Value = GgainR : DecalGP.Value = GdecalR : GammaGP.Value = GgammaR
-            SemiAutoBP.Value = BsemiautoR : GainBP.Value = BgainR : DecalBP.Value = BdecalR : GammaBP.Value = BgammaR
+            BalanceP.Value = BalanceR.Value : HistoP.Value = HistoR.Value : SatP.Value = SatR.Value : ContP.Value = ContR.Value : LumP.Value = LumR.Value
+            SemiAutoRP.Value = SemiAutoRR.Value : GainRP.Value = GainRR.Value : DecalRP.Value = DecalRR.Value : GammaRP.Value = GammaRR.Value
+            SemiAutoGP.Value = SemiAutoGR.Value : GainGP.Value = GainGR.Value : DecalGP.Value = DecalGR.Value : GammaGP.Value = GammaGR.Value
+            SemiAutoBP.Value = SemiAutoBR.Value : GainBP.Value = GainBR.Value : DecalBP.Value = DecalBR.Value : GammaBP.Value = GammaBR.Value
 
             VD_link.ApercuSauvegarde("Recopie R vers P")
         End If

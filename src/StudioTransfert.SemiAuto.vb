@@ -89,19 +89,14 @@ Partial Public Class StudioTransfert
     '------------------------------------------------------------------------------------------------------------------------ 
     Public Sub AutoVersManuel()
 
-        Dim Variable As Decimal
-        Dim Reponse As MsgBoxResult
-
         ' Answering No leaves every control untouched and skips the preview save below.
-        Reponse = MsgBox("Voulez-vous transférer en manuel les données du réglage semi-automatique ?", vbQuestion + vbYesNo, "Confirmation")
-        If Reponse = vbNo Then Exit Sub
+        If MsgBox("Voulez-vous transférer en manuel les données du réglage semi-automatique ?", vbQuestion + vbYesNo, "Confirmation") = vbNo Then Exit Sub
 
-        Variable = SemiAutoRP.Value
         ' Maps a level from -1 to 4 onto the manual controls, with gain always 1. Above 1 it
         ' becomes the gamma (2.5 gives gamma 2.5, offset 0). From 0.01 to 1 it becomes an offset
         ' of (level - 1) * 150 (0.4 gives -90, 1 gives 0). From -1 to 0 the offset stays at -150
         ' and gamma is 1 + level * 0.9 (-0.5 gives 0.55, -1 gives 0.1).
-        Select Case Variable
+        Select Case SemiAutoRP.Value
             ' A level between two ranges, such as 1.005, matches no case and leaves its three
             ' manual controls unchanged.
             Case 1.01 To 4
@@ -120,8 +115,7 @@ Partial Public Class StudioTransfert
                 GainRP.Value = 1
         End Select
 
-        Variable = SemiAutoGP.Value
-        Select Case Variable
+        Select Case SemiAutoGP.Value
             Case 1.01 To 4
                 DecalGP.Value = 0
                 GammaGP.Value = SemiAutoGP.Value
@@ -136,8 +130,7 @@ Partial Public Class StudioTransfert
                 GainGP.Value = 1
         End Select
 
-        Variable = SemiAutoBP.Value
-        Select Case Variable
+        Select Case SemiAutoBP.Value
             Case 1.01 To 4
                 DecalBP.Value = 0
                 GammaBP.Value = SemiAutoBP.Value
@@ -152,8 +145,7 @@ Partial Public Class StudioTransfert
                 GainBP.Value = 1
         End Select
 
-        Variable = SemiAutoRR.Value
-        Select Case Variable
+        Select Case SemiAutoRR.Value
             Case 1.01 To 4
                 DecalRR.Value = 0
                 GammaRR.Value = SemiAutoRR.Value
@@ -168,8 +160,7 @@ Partial Public Class StudioTransfert
                 GainRR.Value = 1
         End Select
 
-        Variable = SemiAutoGR.Value
-        Select Case Variable
+        Select Case SemiAutoGR.Value
             Case 1.01 To 4
                 DecalGR.Value = 0
                 GammaGR.Value = SemiAutoGR.Value
@@ -184,8 +175,7 @@ Partial Public Class StudioTransfert
                 GainGR.Value = 1
         End Select
 
-        Variable = SemiAutoBR.Value
-        Select Case Variable
+        Select Case SemiAutoBR.Value
             Case 1.01 To 4
                 DecalBR.Value = 0
                 GammaBR.Value = SemiAutoBR.Value
@@ -209,15 +199,10 @@ Partial Public Class StudioTransfert
     '------------------------------------------------------------------------------------------------------------------------ 
     Public Sub ManuelVersAuto()
 
-        Dim Variable As Decimal
-        Dim Reponse As MsgBoxResult
-
         ' Answering No leaves every control untouched and skips the preview save below.
-        Reponse = MsgBox("Voulez-vous transférer en semi-automatique les données du réglage manuel ?", vbQuestion + vbYesNo, "Confirmation")
-        If Reponse = vbNo Then Exit Sub
+        If MsgBox("Voulez-vous transférer en semi-automatique les données du réglage manuel ?", vbQuestion + vbYesNo, "Confirmation") = vbNo Then Exit Sub
 
-        Variable = GammaRP.Value
-        Select Case Variable
+        Select Case GammaRP.Value
             ' Each formula here is the inverse of one range in AutoVersManuel. Gamma copies back,
             ' an offset d gives d / 150 + 1 (-90 gives 0.4), and a gamma g at offset -150 gives (g
             ' - 1) / 0.9 (0.55 gives -0.5).
@@ -232,8 +217,7 @@ Partial Public Class StudioTransfert
                 SemiAutoRP.Value = 1
         End Select
 
-        Variable = GammaGP.Value
-        Select Case Variable
+        Select Case GammaGP.Value
             Case 1.01 To 4 And DecalGP.Value = 0
                 SemiAutoGP.Value = GammaGP.Value
             Case 1 And DecalGP.Value < 0
@@ -244,8 +228,7 @@ Partial Public Class StudioTransfert
                 SemiAutoGP.Value = 1
         End Select
 
-        Variable = GammaBP.Value
-        Select Case Variable
+        Select Case GammaBP.Value
             Case 1.01 To 4 And DecalBP.Value = 0
                 SemiAutoBP.Value = GammaBP.Value
             Case 1 And DecalBP.Value < 0
@@ -256,8 +239,7 @@ Partial Public Class StudioTransfert
                 SemiAutoBP.Value = 1
         End Select
 
-        Variable = GammaRR.Value
-        Select Case Variable
+        Select Case GammaRR.Value
             Case 1.01 To 4 And DecalRR.Value = 0
                 SemiAutoRR.Value = GammaRR.Value
             Case 1 And DecalRR.Value < 0
@@ -268,8 +250,7 @@ Partial Public Class StudioTransfert
                 SemiAutoRR.Value = 1
         End Select
 
-        Variable = GammaGR.Value
-        Select Case Variable
+        Select Case GammaGR.Value
             Case 1.01 To 4 And DecalGR.Value = 0
                 SemiAutoGR.Value = GammaGR.Value
             Case 1 And DecalGR.Value < 0
@@ -280,8 +261,7 @@ Partial Public Class StudioTransfert
                 SemiAutoGR.Value = 1
         End Select
 
-        Variable = GammaBR.Value
-        Select Case Variable
+        Select Case GammaBR.Value
             Case 1.01 To 4 And DecalBR.Value = 0
                 SemiAutoBR.Value = GammaBR.Value
             Case 1 And DecalBR.Value < 0

@@ -169,7 +169,6 @@ Module VD_link
         Dim Ligne1 As String
         Dim Temps1 As String
         Dim Temps2 As String
-        Dim FichierConfig As Object
 
         ' The job needs both the editor and a StudioTransfert.ini that has already been written.
         ' Without them it returns silently.
@@ -188,10 +187,8 @@ Module VD_link
         ' FichierConfigFinal is set only by AffectationFichiers, which is reached through
         ' ApercuSauvegarde and UpdateINI above. That call must stay before this copy. The copy
         ' places the current user configuration beside the output file.
-        FichierConfig = SOLRIVEL.VD_link.FichierConfig
-
         ' Mono's CopyFile with a UIOption copies a directory instead: the overwrite form is used.
-        My.Computer.FileSystem.CopyFile(FichierConfig, FichierConfigFinal, True)
+        My.Computer.FileSystem.CopyFile(FichierConfig(), FichierConfigFinal, True)
 
         Dim p As Process = Nothing
 
@@ -291,7 +288,6 @@ Module VD_link
         AffectationFichiers()
 
         Dim CanalEcriture As System.IO.StreamWriter
-        Dim Nbre As Integer
         Dim LectureFichierMemoire As Integer = 25
         Dim I As Integer
         Dim Denominateur_Vtv As String
@@ -322,9 +318,9 @@ Module VD_link
         ' 25/1.
         Select Case My.MySettings.Default.Vtv
             Case "29.97"
-                LectureFichierMemoire = CInt("30000")
+                LectureFichierMemoire = 30000
             Case "59.94"
-                LectureFichierMemoire = CInt("60000")
+                LectureFichierMemoire = 60000
             Case Else
                 LectureFichierMemoire = CInt(My.MySettings.Default.Vtv)
         End Select
@@ -337,8 +333,8 @@ Module VD_link
             Denominateur_Vtv = "1"
         End If
 
-        ParamST.Add("Global NumVtv = " & (LectureFichierMemoire))
-        ParamST.Add("Global DenomVtv = " & (Denominateur_Vtv))
+        ParamST.Add("Global NumVtv = " & LectureFichierMemoire)
+        ParamST.Add("Global DenomVtv = " & Denominateur_Vtv)
 
 
         ParamST.Add("Global ArgentiqueVideo = " & Strings.Left(My.MySettings.Default.ArgentiqueVideo, 1))
@@ -421,9 +417,8 @@ Module VD_link
         ParamST.Add("# Fin du fichier StudioTransfert.ini---------- #")
 
         ' The file is overwritten on every call.
-        CanalEcriture = New System.IO.StreamWriter((PathTravail & "StudioTransfert.ini"))
-        Nbre = ParamST.Count
-        For I = 1 To Nbre
+        CanalEcriture = New System.IO.StreamWriter(PathTravail & "StudioTransfert.ini")
+        For I = 1 To ParamST.Count
             CanalEcriture.WriteLine(ParamST(I))
         Next
         CanalEcriture.Flush()
@@ -485,7 +480,7 @@ Module VD_link
             ' also matches the longer one, and the last matching line wins because cTrouve is
             ' overwritten. The callers in AnalyseCadrage pass a trailing space to keep a longer
             ' name from matching.
-            If Left(cLigneCourante, 7 + Len(LitVariable)) = "Global " & (LitVariable) Then
+            If Left(cLigneCourante, 7 + Len(LitVariable)) = "Global " & LitVariable Then
                 cVariablePropriete = Mid(cLigneCourante, 1, InStr(cLigneCourante, "=") - 1)
                 ' The value is everything after the last "=", untrimmed. A missing name returns
                 ' "", which Val turns into 0.
@@ -601,7 +596,6 @@ Module VD_link
     Function CopieFichierConfig(ByVal FichierThread)
         Dim SousChaineRecherchee As String
         Dim Lecture As String
-        Dim FichierEcriture
 
         Dim Canal As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(FichierThread)
         SousChaineRecherchee = "<setting name=""FichierBrut"" serializeAs=""String"">"
@@ -620,8 +614,7 @@ Module VD_link
         Loop
         Canal.Close()
 
-        FichierEcriture = FichierConfig()
-        My.Computer.FileSystem.CopyFile(FichierThread, FichierEcriture, True)
+        My.Computer.FileSystem.CopyFile(FichierThread, FichierConfig(), True)
 
         Return CopieFichierConfig
     End Function
@@ -798,7 +791,7 @@ Module VD_link
         Dim Info As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(AVSSystem)
         ' This is only a size check. A library file under 1,000,000 bytes is treated as the build
         ' without multithreading.
-        If Val(Info.Length) < 1000000 Then MsgBox("StudioTransfert a détecté que vous n'utilisez pas la bibliothèque MultiThread d'AviSynth." & vbCr & _
+        If Info.Length < 1000000 Then MsgBox("StudioTransfert a détecté que vous n'utilisez pas la bibliothèque MultiThread d'AviSynth." & vbCr & _
                "Utiliser cette bibliothèque peut considérablement augmenter" & vbCr & _
                "les performances du logiciel si vous avez un processeur multicoeurs." & vbCr & _
                 "Pour activer cette fonctionnalité, il suffit de quitter StudioTransfert" & vbCr & _
