@@ -89,12 +89,12 @@ Partial Public Class StudioTransfert
 
     Private Sub TBFichBrut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBFichBrut.Click
 
-        Dim source As String
-        Dim source1 As String
+        Dim CheminPrecedent As String
+        Dim FichierST As String
         ' The previous path is kept so it can be put back if the user declines to load a settings
         ' file.
-        source = TBFichBrut.Text
-        source1 = TBFichBrut.Text
+        CheminPrecedent = TBFichBrut.Text
+        FichierST = TBFichBrut.Text
 
         ' Initialise la boîte de dialogue
         OpenFileDialog1.Filter = "Video Files|*.avi;*.mpg;*.wmv;*.mov;*.mts;*.m2ts;*.m2v;*.mp4;*.ST"
@@ -105,12 +105,12 @@ Partial Public Class StudioTransfert
             TBFichBrut.Text = OpenFileDialog1.FileName
 
             If ExtractFileExt(TBFichBrut.Text) = "ST" Then ' sélection d'un fichier de sauvegarde
-                source1 = TBFichBrut.Text
-                If MsgBox("Voulez-vous charger le fichier de paramètres " + vbCr + source1 + " ?" + vbCr + "ATTENTION : vos paramètres actuels seront écrasés !", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Confirmation") = MsgBoxResult.No Then
-                    TBFichBrut.Text = source
+                FichierST = TBFichBrut.Text
+                If MsgBox("Voulez-vous charger le fichier de paramètres " + vbCr + FichierST + " ?" + vbCr + "ATTENTION : vos paramètres actuels seront écrasés !", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Confirmation") = MsgBoxResult.No Then
+                    TBFichBrut.Text = CheminPrecedent
                     Exit Sub
                 Else
-                    CopieFichierConfig(source1)
+                    CopieFichierConfig(FichierST)
                     My.Settings.Reload()
                     My.Settings.Save()
                     ' After a settings file is loaded, the box shows the raw video recorded in

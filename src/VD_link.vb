@@ -166,9 +166,9 @@ Module VD_link
         '*****************************************************************************
 
 
-        Dim Ligne1 As String
-        Dim Temps1 As String
-        Dim Temps2 As String
+        Dim MessageDeFin As String
+        Dim DureePasse2 As String
+        Dim DureeTraitement As String
 
         ' The job needs both the editor and a StudioTransfert.ini that has already been written.
         ' Without them it returns silently.
@@ -254,18 +254,18 @@ Module VD_link
         StudioTransfert.LabelTraitement.ForeColor = Color.Lime
         ' Durations are seconds read from Global lines. A missing entry gives 0, which is shown as
         ' "Instantané".
-        Temps1 = ConvertirSecondes(Val(LectureFichier(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\StudioTransfert\DureePasses.txt", "DureePasse2")))
-        Temps2 = ConvertirSecondes(Val(LectureFichier(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\StudioTransfert\DureePasses.txt", "DureeTraitement")))
+        DureePasse2 = ConvertirSecondes(Val(LectureFichier(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\StudioTransfert\DureePasses.txt", "DureePasse2")))
+        DureeTraitement = ConvertirSecondes(Val(LectureFichier(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\StudioTransfert\DureePasses.txt", "DureeTraitement")))
         ' For "4-Video" the second-pass duration is not shown.
         If My.MySettings.Default.ArgentiqueVideo = "4-Video" Then
-            Ligne1 = "Fin du traitement." & vbCrLf & "VirtualDub n'a retourné aucune erreur." & vbCrLf & "Durée du traitement : " & Temps2
+            MessageDeFin = "Fin du traitement." & vbCrLf & "VirtualDub n'a retourné aucune erreur." & vbCrLf & "Durée du traitement : " & DureeTraitement
         Else
-            Ligne1 = "Fin du traitement." & vbCrLf & "VirtualDub n'a retourné aucune erreur." & vbCrLf & "Durée du traitement : " & Temps2 & vbCrLf & "Durée de la seconde passe : " & Temps1
+            MessageDeFin = "Fin du traitement." & vbCrLf & "VirtualDub n'a retourné aucune erreur." & vbCrLf & "Durée du traitement : " & DureeTraitement & vbCrLf & "Durée de la seconde passe : " & DureePasse2
         End If
 
         ' Only exit code 0 counts as success.
         If CodeDeSortie = 0 Then
-            MsgBox(Ligne1, MsgBoxStyle.Information + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, "Traitement VirtualDub terminé")
+            MsgBox(MessageDeFin, MsgBoxStyle.Information + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, "Traitement VirtualDub terminé")
         Else
             MsgBox("Un incident est survenu pendant le traitement par VirtualDub !" & vbCrLf & "Le code erreur est " & Str(CodeDeSortie) & ".", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, "Anomalie de traitement !")
         End If
@@ -288,7 +288,7 @@ Module VD_link
         AffectationFichiers()
 
         Dim CanalEcriture As System.IO.StreamWriter
-        Dim LectureFichierMemoire As Integer = 25
+        Dim Numerateur_Vtv As Integer = 25
         Dim I As Integer
         Dim Denominateur_Vtv As String
 
@@ -318,11 +318,11 @@ Module VD_link
         ' 25/1.
         Select Case My.MySettings.Default.Vtv
             Case "29.97"
-                LectureFichierMemoire = 30000
+                Numerateur_Vtv = 30000
             Case "59.94"
-                LectureFichierMemoire = 60000
+                Numerateur_Vtv = 60000
             Case Else
-                LectureFichierMemoire = CInt(My.MySettings.Default.Vtv)
+                Numerateur_Vtv = CInt(My.MySettings.Default.Vtv)
         End Select
 
         ' This must match the Select above: only the two rates mapped to 30000 and 60000 take the
@@ -333,7 +333,7 @@ Module VD_link
             Denominateur_Vtv = "1"
         End If
 
-        ParamST.Add("Global NumVtv = " & LectureFichierMemoire)
+        ParamST.Add("Global NumVtv = " & Numerateur_Vtv)
         ParamST.Add("Global DenomVtv = " & Denominateur_Vtv)
 
 
@@ -568,11 +568,11 @@ Module VD_link
         FichierConfig = Chemin
     End Function
 
-    Function LectureFichierConfig(ByVal FichierThread)
+    Function LectureFichierConfig(ByVal FichierParametres)
         Dim SousChaineRecherchee As String
         Dim Lecture As String
 
-        Dim Canal As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(FichierThread)
+        Dim Canal As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(FichierParametres)
         SousChaineRecherchee = "<setting name=""FichierBrut"" serializeAs=""String"">"
         LectureFichierConfig = ""
 
@@ -593,11 +593,11 @@ Module VD_link
         Return LectureFichierConfig
     End Function
 
-    Function CopieFichierConfig(ByVal FichierThread)
+    Function CopieFichierConfig(ByVal FichierParametres)
         Dim SousChaineRecherchee As String
         Dim Lecture As String
 
-        Dim Canal As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(FichierThread)
+        Dim Canal As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(FichierParametres)
         SousChaineRecherchee = "<setting name=""FichierBrut"" serializeAs=""String"">"
         CopieFichierConfig = ""
 
@@ -614,7 +614,7 @@ Module VD_link
         Loop
         Canal.Close()
 
-        My.Computer.FileSystem.CopyFile(FichierThread, FichierConfig(), True)
+        My.Computer.FileSystem.CopyFile(FichierParametres, FichierConfig(), True)
 
         Return CopieFichierConfig
     End Function
